@@ -1,0 +1,10 @@
+namespace ScammerScoreboard
+{
+    public partial class about
+    {
+        public about()
+        {
+            InitializeComponent();
+        }
+    }
+}
