@@ -18,20 +18,18 @@ namespace ScammerScoreboard
 
         public Action add()
         {
-            Action func = default;
-            int foo = 10;
-            int foo2 = Conversions.ToInteger(Label6.Text);
-            Label6.Text = Conversions.ToString(checked(foo + foo2));
-            return func;
+            int points = 10;
+            int score = Conversions.ToInteger(Label6.Text);
+            Label6.Text = Conversions.ToString(checked(points + score));
+            return null;
         }
 
         public Action bonus()
         {
-            Action func = default;
-            int foo = 5;
-            int foo2 = Conversions.ToInteger(Label6.Text);
-            Label6.Text = Conversions.ToString(checked(foo + foo2));
-            return func;
+            int points = 5;
+            int score = Conversions.ToInteger(Label6.Text);
+            Label6.Text = Conversions.ToString(checked(points + score));
+            return null;
         }
 
         private void Button1_Click(object sender, EventArgs e)

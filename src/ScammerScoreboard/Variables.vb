@@ -5,17 +5,17 @@ Public Class Variables
         input.Text = input.Text.Replace("%ver%", ver)
     End Sub
     Public Function add()
-        Dim te As Integer = 10
+        Dim points As Integer = 10
         ' Label text converts implicitly to Integer, so non-numeric score text throws
         ' InvalidCastException.
-        Dim te2 As Integer = main.Label6.Text
-        main.Label6.Text = te + te2
+        Dim score As Integer = main.Label6.Text
+        main.Label6.Text = points + score
         Return VariantType.Null
     End Function
     Public Function bonus()
-        Dim te As Integer = 5
-        Dim te2 As Integer = main.Label6.Text
-        main.Label6.Text = te + te2
+        Dim points As Integer = 5
+        Dim score As Integer = main.Label6.Text
+        main.Label6.Text = points + score
         Return VariantType.Null
     End Function
 End Class
